@@ -163,24 +163,37 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>Runs its marquee while Properties.Stopped is False; Stopped may be set from any thread.</summary>
+    ''' <summary>
+    ''' Runs its marquee (a block that fills and restarts) while Properties.Stopped is False;
+    ''' Stopped may be set from any thread.
+    ''' </summary>
     Public Class MarqueeProgressBarControl
         Inherits ProgressBar
 
         Public ReadOnly Property Properties As Repository.RepositoryItemMarqueeProgressBar
         Public Property MenuManager As Object
         Public Property EditValue As Object
+        Private ReadOnly timer As New Timer With {.Interval = 50}
 
         Public Sub New()
             Properties = New Repository.RepositoryItemMarqueeProgressBar With {.Owner = Me}
+            AddHandler timer.Tick, Sub() Value = (Value + 2) Mod (Maximum + 1)
         End Sub
 
         Friend Sub ShowStopped(stopped As Boolean)
-            If InvokeRequired Then
+            If timer.Enabled = Not stopped Then
+                Return
+            ElseIf InvokeRequired Then
                 Invoke(New Action(Of Boolean)(AddressOf ShowStopped), stopped)
             Else
-                Style = If(stopped, ProgressBarStyle.Blocks, ProgressBarStyle.Marquee)
+                timer.Enabled = Not stopped
+                Value = 0
             End If
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then timer.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
     End Class
 End Namespace
