@@ -208,12 +208,10 @@ Namespace DevExpress.XtraEditors.Controls
     End Class
 
     Public Class RadioGroupItem
-        Public ReadOnly Property Value As Object
         Public ReadOnly Property Description As String
         Public ReadOnly Property Enabled As Boolean
 
         Public Sub New(value As Object, description As String, Optional enabled As Boolean = True)
-            Me.Value = value
             Me.Description = description
             Me.Enabled = enabled
         End Sub
