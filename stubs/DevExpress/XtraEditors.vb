@@ -140,7 +140,7 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ''' <summary>
-    ''' One radio button a item, top to bottom. SelectedIndex stays -1 until one is picked; an item
+    ''' One radio button for each item, top to bottom. SelectedIndex stays -1 until one is picked; an item
     ''' that is not enabled is greyed and cannot be picked. SelectedIndex can be read from any thread.
     ''' </summary>
     Public Class RadioGroup
