@@ -14,8 +14,8 @@ Imports Aspose.Recognition
 
 ''' <summary>
 ''' Main window of the wizard. Page events collect the source PDF, the output format and layout and
-''' the destination, then start BackgroundWorker1. The worker reads the choices back from the same
-''' controls, and the finish flag decides whether closing asks for confirmation.
+''' the destination, then start BackgroundWorker1. convertdocs hands the worker the choices read from the
+''' same controls, and the finish flag decides whether closing asks for confirmation.
 ''' </summary>
 Public Class RibbonForm1
     ''' <summary>
@@ -37,8 +37,8 @@ Public Class RibbonForm1
     Dim finish As Boolean = False
     Dim converted As Boolean = True
     ''' <summary>
-    ''' Output path of the last successful conversion, copied from TextEdit2 in DoWork and opened by
-    ''' the preview button. It is left unchanged when a conversion is skipped or cancelled.
+    ''' Output path of the last successful conversion, recorded in DoWork as TextEdit2 held it, and
+    ''' opened by the preview button. It is left unchanged when a conversion is skipped or cancelled.
     ''' </summary>
     Dim str As String
     ''' <summary>
@@ -227,7 +227,7 @@ Public Class RibbonForm1
             WizardPage4.AllowBack = False
             ' BackgroundWorker throws InvalidOperationException if a run is already in progress.
             ' The Catch below shows that message instead of starting a second run.
-            BackgroundWorker1.RunWorkerAsync()
+            BackgroundWorker1.RunWorkerAsync(New Object() {RadioGroup2.SelectedIndex, TextEdit1.Text, TextEdit2.Text})
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -346,44 +346,45 @@ Public Class RibbonForm1
     End Sub
 
     ''' <summary>
-    ''' Runs on a worker thread and reads the layout choice and both paths from the form's controls.
-    ''' The output path in TextEdit2 is passed exactly as chosen, including the extension picked in
-    ''' the save dialog.
+    ''' Runs on a worker thread with the layout choice and both paths that convertdocs read from the
+    ''' form's controls, and touches the controls only through Invoke. The output path from TextEdit2
+    ''' is passed exactly as chosen, including the extension picked in the save dialog.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Dim layout As Integer = e.Argument(0), source As String = e.Argument(1), destination As String = e.Argument(2)
         If batch = True Then
 
         Else
             If convertall = True Then
 
                 ' Layout 0 (Flow Layout) converts with RecognitionMode.Flow.
-                If RadioGroup2.SelectedIndex = 0 Then
-                    PdfRecognizer.Convert(TextEdit1.Text, TextEdit2.Text, RecognitionMode.Flow)
+                If layout = 0 Then
+                    PdfRecognizer.Convert(source, destination, RecognitionMode.Flow)
                     ' Checked only after Convert returns. A cancel requested during the call still
                     ' leaves the output written but skips recording it in str.
                     If BackgroundWorker1.CancellationPending = True Then
                         Exit Sub
                     Else
-                        MarqueeProgressBarControl1.Properties.Stopped = False
+                        Invoke(New Action(Sub() MarqueeProgressBarControl1.Properties.Stopped = False))
                         converted = True
-                        str = TextEdit2.Text
+                        str = destination
                     End If
                 End If
                 ' Layout 1 (Textbox) uses RecognitionMode.Default and is the only layout with the
                 ' page-count check.
-                If RadioGroup2.SelectedIndex = 1 Then
-                    Dim doc As New PDFDocument(TextEdit1.Text)
+                If layout = 1 Then
+                    Dim doc As New PDFDocument(source)
                     ' Opens the source PDF to count its pages and converts only when there are
                     ' fewer than 6. Example: 5 pages passes because 5 < 6; 6 pages shows the trial
                     ' message, and no output is written.
                     If doc.Pages.Count < 6 Then
-                        PdfRecognizer.Convert(TextEdit1.Text, TextEdit2.Text, RecognitionMode.Default)
+                        PdfRecognizer.Convert(source, destination, RecognitionMode.Default)
                         If BackgroundWorker1.CancellationPending = True Then
                             Exit Sub
                         Else
-                            MarqueeProgressBarControl1.Properties.Stopped = False
+                            Invoke(New Action(Sub() MarqueeProgressBarControl1.Properties.Stopped = False))
                             converted = True
-                            str = TextEdit2.Text
+                            str = destination
                         End If
 
                     Else
@@ -393,14 +394,14 @@ Public Class RibbonForm1
                 End If
                 ' Layout 2 (Extract Text) uses RecognitionMode.Flow, like layout 0. The .txt
                 ' destination comes from SimpleButton5_Click.
-                If RadioGroup2.SelectedIndex = 2 Then
-                    PdfRecognizer.Convert(TextEdit1.Text, TextEdit2.Text, RecognitionMode.Flow)
+                If layout = 2 Then
+                    PdfRecognizer.Convert(source, destination, RecognitionMode.Flow)
                     If BackgroundWorker1.CancellationPending = True Then
                         Exit Sub
                     Else
-                        MarqueeProgressBarControl1.Properties.Stopped = False
+                        Invoke(New Action(Sub() MarqueeProgressBarControl1.Properties.Stopped = False))
                         converted = True
-                        str = TextEdit2.Text
+                        str = destination
                     End If
                 End If
             End If
@@ -409,9 +410,14 @@ Public Class RibbonForm1
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' Runs after DoWork ends by any path: normal return, early exit on cancellation, skipped
-        ' conversion or exception. The same completion text is shown in each case.
+        ' conversion or exception. An exception shows its message and keeps Next locked, so Cancel
+        ' closes at once; every other path shows the same completion text.
         finish = True
         MarqueeProgressBarControl1.Properties.Stopped = True
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' Re-enables Next so the user can reach the completion page. Together with finish = True,
         ' this ends the exit prompt.
         WizardPage4.AllowNext = True

@@ -54,6 +54,22 @@ Public Class ConversionTests
         Quit(form)
     End Sub
 
+    <Fact>
+    Public Sub UnreadablePdfShowsTheErrorAndNotCompletion()
+        Dim form = Start.MainWindow()
+        Dim pdf = Path.ChangeExtension(Path.GetTempFileName(), ".pdf")
+        File.WriteAllText(pdf, "not a PDF")
+        Using answer As New DialogAnswer(DialogResult.OK)
+            WalkToLocation(form, pdf, 0, 0)
+            form.TextEdit2.Text = Path.ChangeExtension(pdf, ".doc")
+            Press(form, "Next >")
+            PumpUntil(Function() answer.Message IsNot Nothing)
+            Assert.Equal("Error", answer.Caption)
+        End Using
+        Assert.NotEqual("Conversion Complete. Click on next to proceed.", form.LabelControl2.Text)
+        Quit(form)
+    End Sub
+
     ''' <summary>Walks the wizard with a new PDF of the given pages and waits for the conversion.</summary>
     Private Shared Function Convert(form As beldebex.RibbonForm1, pages As Integer, format As Integer, layout As Integer, extension As String) As String
         Dim pdf = MakePdf(pages)
