@@ -141,7 +141,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' One radio button for each item, top to bottom. SelectedIndex stays -1 until one is picked; an item
-    ''' that is not enabled is greyed and cannot be picked. SelectedIndex can be read from any thread.
+    ''' that is not enabled is greyed and cannot be picked.
     ''' </summary>
     Public Class RadioGroup
         Inherits FlowLayoutPanel
@@ -164,8 +164,7 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ''' <summary>
-    ''' Runs its marquee (a block that fills and restarts) while Properties.Stopped is False;
-    ''' Stopped may be set from any thread.
+    ''' Runs its marquee (a block that fills and restarts) while Properties.Stopped is False.
     ''' </summary>
     Public Class MarqueeProgressBarControl
         Inherits ProgressBar
@@ -181,14 +180,9 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Friend Sub ShowStopped(stopped As Boolean)
-            If timer.Enabled = Not stopped Then
-                Return
-            ElseIf InvokeRequired Then
-                Invoke(New Action(Of Boolean)(AddressOf ShowStopped), stopped)
-            Else
-                timer.Enabled = Not stopped
-                Value = 0
-            End If
+            If timer.Enabled = Not stopped Then Return
+            timer.Enabled = Not stopped
+            Value = 0
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
