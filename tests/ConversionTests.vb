@@ -29,10 +29,10 @@ Public Class ConversionTests
     Public Sub TextboxLayoutConvertsFivePagesLineByLine()
         Dim form = Start.MainWindow()
         Using answer As New DialogAnswer(DialogResult.OK)
-            Dim output = Convert(form, 5, 7, 1, ".xml")
+            Dim xml = File.ReadAllText(Convert(form, 5, 7, 1, ".xml"))
             Assert.Null(answer.Message)
-            Assert.Contains("<w:t>Page 5 first line</w:t>", File.ReadAllText(output))
-            Assert.Contains("<w:t>Page 5 second line</w:t>", File.ReadAllText(output))
+            Assert.Contains("<w:t>Page 5 first line</w:t>", xml)
+            Assert.Contains("<w:t>Page 5 second line</w:t>", xml)
         End Using
         Quit(form)
     End Sub
